@@ -192,22 +192,22 @@ Public Class OBJSocial
     End Function
 
     ''' <summary>
-    ''' Images load from lib\Socialmedia beside the executable, and any missing file throws out of
+    ''' Images load from lib/Socialmedia beside the executable, and any missing file throws out of
     ''' Init. Collection.Add throws on a repeated key, so this runs once per fresh imagemap.
     ''' </summary>
     Public Sub PreloadImages()
         Dim ffix As New IO.FileInfo(Application.ExecutablePath)
 
-        Me.sharebmp = New Bitmap(ffix.Directory.FullName & "\lib\Socialmedia\share.png")
-        Me.facebmp = New Bitmap(ffix.Directory.FullName & "\lib\Socialmedia\fbStandard.png")
-        Me.twitbmp = New Bitmap(ffix.Directory.FullName & "\lib\Socialmedia\twStandard.png")
-        Me.stumbmp = New Bitmap(ffix.Directory.FullName & "\lib\Socialmedia\stStandard.png")
-        Me.tumbbmp = New Bitmap(ffix.Directory.FullName & "\lib\Socialmedia\tuStandard.png")
-        Me.reddbmp = New Bitmap(ffix.Directory.FullName & "\lib\Socialmedia\reStandard.png")
-        Me.diggbmp = New Bitmap(ffix.Directory.FullName & "\lib\Socialmedia\diStandard.png")
-        Me.googbmp = New Bitmap(ffix.Directory.FullName & "\lib\Socialmedia\goStandard.png")
-        Me.linkbmp = New Bitmap(ffix.Directory.FullName & "\lib\Socialmedia\liStandard.png")
-        Me.delibmp = New Bitmap(ffix.Directory.FullName & "\lib\Socialmedia\deStandard.png")
+        Me.sharebmp = New Bitmap(ffix.Directory.FullName & "/lib/Socialmedia/share.png")
+        Me.facebmp = New Bitmap(ffix.Directory.FullName & "/lib/Socialmedia/fbStandard.png")
+        Me.twitbmp = New Bitmap(ffix.Directory.FullName & "/lib/Socialmedia/twStandard.png")
+        Me.stumbmp = New Bitmap(ffix.Directory.FullName & "/lib/Socialmedia/stStandard.png")
+        Me.tumbbmp = New Bitmap(ffix.Directory.FullName & "/lib/Socialmedia/tuStandard.png")
+        Me.reddbmp = New Bitmap(ffix.Directory.FullName & "/lib/Socialmedia/reStandard.png")
+        Me.diggbmp = New Bitmap(ffix.Directory.FullName & "/lib/Socialmedia/diStandard.png")
+        Me.googbmp = New Bitmap(ffix.Directory.FullName & "/lib/Socialmedia/goStandard.png")
+        Me.linkbmp = New Bitmap(ffix.Directory.FullName & "/lib/Socialmedia/liStandard.png")
+        Me.delibmp = New Bitmap(ffix.Directory.FullName & "/lib/Socialmedia/deStandard.png")
         imagemap.Add(facebmp, "fb")
         imagemap.Add(twitbmp, "tw")
         imagemap.Add(stumbmp, "st")
@@ -724,17 +724,17 @@ Public Class OBJSocial
     End Function
 
     ''' <summary>
-    ''' Builds &lt;page folder&gt;\images\&lt;page name without extension&gt;_&lt;object
+    ''' Builds &lt;page folder&gt;/images/&lt;page name without extension&gt;_&lt;object
     ''' name&gt;&lt;suffix&gt;.png and creates the images folder if needed. Example: index.html with
-    ''' object obj1 and suffix "default" gives images\index_obj1default.png.
+    ''' object obj1 and suffix "default" gives images/index_obj1default.png.
     ''' </summary>
     Public Function ExportCreateFilename(suffix As String) As String
         Dim str As String = ""
 
         m_kernel.GetCurrentHTMLName(str)
         Dim currenthtml As New IO.FileInfo(str)
-        IO.Directory.CreateDirectory(currenthtml.DirectoryName & "\images")
-        Return currenthtml.DirectoryName & "\images\" & currenthtml.Name.Substring(0, currenthtml.Name.Length - currenthtml.Extension.Length) & "_" & Me.m_objectwrp.objectname & suffix & ".png"
+        IO.Directory.CreateDirectory(currenthtml.DirectoryName & "/images")
+        Return currenthtml.DirectoryName & "/images/" & currenthtml.Name.Substring(0, currenthtml.Name.Length - currenthtml.Extension.Length) & "_" & Me.m_objectwrp.objectname & suffix & ".png"
     End Function
 
     Public Function Export2DImageToFile(color As String) As String

@@ -1,0 +1,38 @@
+Imports LMHypKernelWrp11
+
+''' <summary>
+''' The options tab as the host shows it: ShowTabElement into a tab page, then the user's edits.
+''' </summary>
+Public Class TabTests
+
+    Private ReadOnly kernel As New CLMKernel()
+
+    Private Shared Function Shown(ByVal obj As LMSocial.OBJSocial) As Control
+        Dim page As New TabPage()
+        obj.ShowTabElement(page)
+        Return page.Controls(0)
+    End Function
+
+    Private Shared Function Box(ByVal tab As Control, ByVal name As String) As Object
+        Return tab.Controls.Find(name, True).Single()
+    End Function
+
+    <Fact>
+    Public Sub TickingNetworksEditsTheObject()
+        Dim obj = NewSocial(kernel, "TickTest")
+        Dim tab = Shown(obj)
+
+        Box(tab, "faceActiveChk").Checked = True
+        Box(tab, "twitActiveChk").Checked = True
+        Assert.Equal({"fb", "tw"}, obj.m_socorder.ToArray())
+        Assert.Equal({55 + 20, 60 + 62 + 12 + 20}, {obj.m_objectwrp.w, obj.m_objectwrp.h})
+        Assert.Equal(2, kernel.UndoRecords.Count)
+
+        Box(tab, "faceActiveChk").Checked = False
+        Assert.Equal({"tw"}, obj.m_socorder.ToArray())
+
+        Box(tab, "HorizontalRad").Checked = True
+        Assert.False(obj.m_orientation)
+    End Sub
+
+End Class
