@@ -75,7 +75,7 @@ Public Class TabSocial
     End Sub
 
     Private Sub fillSocialBox()
-
+        displaycbo.Items.Clear()
         displaycbo.Items.Add("Slide")
         displaycbo.Items.Add("Static")
         displaycbo.SelectedIndex = 0
@@ -120,8 +120,11 @@ Public Class TabSocial
         Me.verticalRad.Checked = m_social.m_orientation
         ' Sets both buttons explicitly so one of the pair is always checked after loading.
         Me.HorizontalRad.Checked = Not Me.verticalRad.Checked
-        ' Each entry ticks at most one box: the first matching code in this chain wins. Boxes are
-        ' only ticked here, never cleared.
+        ' Each entry ticks at most one box: the first matching code in this chain wins. The boxes
+        ' are cleared first, as a Reset tab still shows the previous object's.
+        For Each chk As CheckBox In Me.GroupBox1.Controls
+            chk.Checked = False
+        Next
         For indexNum As Integer = 0 To socorder.Count - 1
             If socorder(indexNum).Contains("fb") Then
                 Me.faceActiveChk.Checked = True

@@ -35,4 +35,21 @@ Public Class TabTests
         Assert.False(obj.m_orientation)
     End Sub
 
+    <Fact>
+    Public Sub ResetTabShowsTheOtherObject()
+        Dim first = LoadSocial(kernel, Block(0, 0, True, "fb", "li"))
+        first.m_objectwrp.dllname = "ResetTest"
+        Dim second = LoadSocial(kernel, Block(0, 0, False, "tw"))
+        second.m_objectwrp.dllname = "ResetTest"
+        Dim tab = Shown(first)
+        Assert.Same(tab, Shown(second))
+
+        Assert.False(Box(tab, "faceActiveChk").Checked)
+        Assert.False(Box(tab, "linkActiveChk").Checked)
+        Assert.True(Box(tab, "twitActiveChk").Checked)
+        Assert.True(Box(tab, "HorizontalRad").Checked)
+        Assert.Equal(2, Box(tab, "displaycbo").Items.Count)
+        Assert.Empty(kernel.UndoRecords)
+    End Sub
+
 End Class
