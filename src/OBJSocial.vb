@@ -618,7 +618,7 @@ Public Class OBJSocial
         Me.m_displayBox = tmpobj.m_displayBox
         Me.m_socorder = tmpobj.m_socorder
         Me.m_orientation = tmpobj.m_orientation
-
+        Calcul()
     End Sub
 
     ''' <summary>

@@ -87,6 +87,7 @@ Public Class ObjectTests
         Assert.Equal({"go", "fb"}, obj.m_socorder.ToArray())
         Assert.False(obj.m_orientation)
         Assert.Equal(source.m_socialobj, obj.m_socialobj)
+        Assert.Equal({source.m_objectwrp.w, source.m_objectwrp.h}, {obj.m_objectwrp.w, obj.m_objectwrp.h})
     End Sub
 
     <Fact>
