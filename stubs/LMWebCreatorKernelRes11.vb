@@ -38,7 +38,7 @@ Namespace LMWebCreatorKernelRes11
     Public Class LMTabGeneral
         Inherits UserControl
 
-        Private m_label As New Label With {.AutoSize = True}
+        Protected m_label As New Label With {.AutoSize = True}
 
         Public Sub New()
             Controls.Add(m_label)
@@ -51,13 +51,7 @@ Namespace LMWebCreatorKernelRes11
     End Class
 
     Public Class LMTabPosition
-        Inherits UserControl
-
-        Private m_label As New Label With {.AutoSize = True}
-
-        Public Sub New()
-            Controls.Add(m_label)
-        End Sub
+        Inherits LMTabGeneral
 
         Public Sub InitTP(ByVal obj As CLMObject, ByVal ParamArray flags As Boolean())
             m_label.Text = obj.objectname & ": " & obj.w & " x " & obj.h & vbCrLf & String.Join(", ", flags)
