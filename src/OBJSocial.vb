@@ -92,7 +92,7 @@ Public Class OBJSocial
             ' element; that is why the tag scan stops at Length - 2. Fewer than six lines throws
             ' here, and the Catch turns that into a False load.
             Dim llines As String() = Split(Me.m_socialobj, vbCrLf)
-            Me.m_displayBox(0) = "False"
+            Me.m_displayBox(0) = llines(0)
             Me.m_displayBox(1) = llines(1)
             Me.m_displayBox(2) = llines(2)
             Me.m_displayBox(3) = llines(3)
@@ -149,7 +149,7 @@ Public Class OBJSocial
     Public Overrides Function Save(ByVal fio As KernFileIO.KernFileIO) As Boolean
         Dim ccnt1 As Integer
 
-        Me.m_socialobj = "False" & vbCrLf
+        Me.m_socialobj = Me.m_displayBox(0) & vbCrLf
         Me.m_socialobj &= Me.m_displayBox(1) & vbCrLf
         Me.m_socialobj &= Me.m_displayBox(2) & vbCrLf
         Me.m_socialobj &= Me.m_displayBox(3) & vbCrLf
@@ -340,6 +340,7 @@ Public Class OBJSocial
             End If
 
             lPath = New Drawing2D.GraphicsPath
+            fbrush.Dispose()
             fbrush = GetBrush(Me.m_displayBox(5), tmpcol, tmpcol2, 0 + Me.m_border + xi, 0 + Me.m_border + yi, wi + (m_padding * 2), hi + (m_padding * 2) + 2)
             AddRoundRect(lPath, 0 + Me.m_border + xi, 0 + Me.m_border + yi, wi + (m_marge * 2), hi + (m_marge * 2), mradius)
 
@@ -382,6 +383,10 @@ Public Class OBJSocial
         Me.m_height = hi
         m_padding = m_marge
         m_border = m_border
+        mycolor.Dispose()
+        mybrush.Dispose()
+        If fbrush IsNot Nothing Then fbrush.Dispose()
+        If lPath IsNot Nothing Then lPath.Dispose()
 
     End Sub
 
@@ -608,15 +613,14 @@ Public Class OBJSocial
     End Sub
 
     ''' <summary>
-    ''' Assigning m_displayBox and m_socorder shares the same array and list objects with the
-    ''' source, so later edits to either object show in both.
+    ''' m_displayBox and m_socorder are cloned, so later edits to either object stay its own.
     ''' </summary>
     Public Overrides Sub CopyFrom(ByVal obj As KernelManageObject.CLMManageObject)
         Dim tmpobj = CType(obj, LMSocial.OBJSocial)
         Me.m_socialobj = tmpobj.m_socialobj
 
-        Me.m_displayBox = tmpobj.m_displayBox
-        Me.m_socorder = tmpobj.m_socorder
+        Me.m_displayBox = tmpobj.m_displayBox.Clone()
+        Me.m_socorder = tmpobj.m_socorder.Clone()
         Me.m_orientation = tmpobj.m_orientation
         Calcul()
     End Sub
@@ -663,6 +667,9 @@ Public Class OBJSocial
 
 
         tempbmp.Save(fname, System.Drawing.Imaging.ImageFormat.Png)
+        brush.Dispose()
+        g1.Dispose()
+        tempbmp.Dispose()
         Return fname
     End Function
 
@@ -746,7 +753,7 @@ Public Class OBJSocial
         m_kernel.FindColorInPalette(color, alpha, tmpr, tmpg, tmpb, fnt, -1)
         tmpbgcolor = alpha * 255
 
-        If alpha < 255 Then
+        If tmpbgcolor < 255 Then
             backtrans = True
         End If
         Return ExportDrawToFile(backtrans, color)

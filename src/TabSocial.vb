@@ -86,7 +86,7 @@ Public Class TabSocial
     ''' from m_social does.
     ''' </summary>
     Public Sub setSocialObjects()
-        displayBox(0) = False
+        displayBox(0) = Me.displaycbo.SelectedItem
         displayBox(1) = Me.Bodystartuclibcol.Couleur
         displayBox(2) = Me.borderccbo.Couleur
         displayBox(3) = Me.borderwidthnud.Value
@@ -236,12 +236,13 @@ Public Class TabSocial
             socorder.Remove("di")
         Else
             ' New codes are appended, so socorder keeps the order in which networks were switched
-            ' on. The Contains check keeps each code unique. UpdateObject below still runs when
-            ' the add is refused.
+            ' on. The Contains check keeps each code unique. A refused add unticks the box again,
+            ' and UpdateObject below still runs.
             If validateAddGroup() Then
                 If (Not socorder.Contains("di")) Then
                     socorder.Add("di")
                 End If
+            Else : diggActiveChk.Checked = False
             End If
         End If
         UpdateObject()
@@ -256,6 +257,7 @@ Public Class TabSocial
                 If (Not socorder.Contains("li")) Then
                     socorder.Add("li")
                 End If
+            Else : linkActiveChk.Checked = False
             End If
         End If
         UpdateObject()
@@ -270,6 +272,7 @@ Public Class TabSocial
                 If (Not socorder.Contains("tu")) Then
                     socorder.Add("tu")
                 End If
+            Else : tumbActiveChk.Checked = False
             End If
         End If
         UpdateObject()
@@ -284,6 +287,7 @@ Public Class TabSocial
                 If (Not socorder.Contains("st")) Then
                     socorder.Add("st")
                 End If
+            Else : stumActiveChk.Checked = False
             End If
         End If
         UpdateObject()
@@ -298,6 +302,7 @@ Public Class TabSocial
                 If (Not socorder.Contains("re")) Then
                     socorder.Add("re")
                 End If
+            Else : reddActiveChk.Checked = False
             End If
         End If
         UpdateObject()
@@ -312,6 +317,7 @@ Public Class TabSocial
                 If (Not socorder.Contains("de")) Then
                     socorder.Add("de")
                 End If
+            Else : deliActiveChk.Checked = False
             End If
         End If
         UpdateObject()
@@ -326,6 +332,7 @@ Public Class TabSocial
                 If (Not socorder.Contains("go")) Then
                     socorder.Add("go")
                 End If
+            Else : googActiveChk.Checked = False
             End If
         End If
         UpdateObject()
@@ -340,6 +347,7 @@ Public Class TabSocial
                 If (Not socorder.Contains("tw")) Then
                     socorder.Add("tw")
                 End If
+            Else : twitActiveChk.Checked = False
             End If
         End If
         UpdateObject()
@@ -355,6 +363,7 @@ Public Class TabSocial
                 If (Not socorder.Contains("fb")) Then
                     socorder.Add("fb")
                 End If
+            Else : faceActiveChk.Checked = False
             End If
         End If
         UpdateObject()

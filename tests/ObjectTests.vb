@@ -88,6 +88,11 @@ Public Class ObjectTests
         Assert.False(obj.m_orientation)
         Assert.Equal(source.m_socialobj, obj.m_socialobj)
         Assert.Equal({source.m_objectwrp.w, source.m_objectwrp.h}, {obj.m_objectwrp.w, obj.m_objectwrp.h})
+
+        obj.m_socorder.Add("tw")
+        obj.m_displayBox(3) = "5"
+        Assert.Equal({"go", "fb"}, source.m_socorder.ToArray())
+        Assert.Equal("2", source.m_displayBox(3))
     End Sub
 
     <Fact>

@@ -33,6 +33,10 @@ Public Class TabTests
 
         Box(tab, "HorizontalRad").Checked = True
         Assert.False(obj.m_orientation)
+
+        Box(tab, "displaycbo").SelectedItem = "Static"
+        Assert.Equal("Static", obj.m_displayBox(0))
+        Assert.Equal("Static", LoadSocial(kernel, Exported(Sub(fio) obj.Save(fio))).m_displayBox(0))
     End Sub
 
     <Fact>
