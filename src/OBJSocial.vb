@@ -64,7 +64,7 @@ Public Class OBJSocial
     Public Overrides ReadOnly Property ObjectName() As String
         Get
 
-            If Me.m_objectwrp Is Nothing = True Then Return ""
+            If Me.m_objectwrp Is Nothing Then Return ""
             Return Me.m_objectwrp.objectname
         End Get
     End Property
@@ -228,7 +228,6 @@ Public Class OBJSocial
     Sub Calcul()
         Dim m_actual_width As Integer = 0
         Dim m_actual_height As Integer = 0
-        Dim m_smargin As Integer = 10
         m_border = CInt(Me.m_displayBox(3))
 
         If Me.m_socorder.Count > 0 Then
@@ -296,7 +295,6 @@ Public Class OBJSocial
     End Sub
 
     Public Overrides Sub Draw(ByVal graf As System.Drawing.Graphics, ByVal xi As Integer, ByVal yi As Integer, ByVal wi As Integer, ByVal hi As Integer)
-        Dim ffix As New IO.FileInfo(Application.ExecutablePath)
         Dim fontname, rr, gg, bb As Integer
         Dim alpha As Double
         Dim lPath As Drawing2D.GraphicsPath
@@ -309,9 +307,6 @@ Public Class OBJSocial
         alpha *= 255
         Dim mycolor As New Pen(Color.FromArgb(alpha, rr, gg, bb))
         Dim mybrush As New SolidBrush(Color.FromArgb(alpha, rr, gg, bb))
-        m_kernel.FindColorInPalette(Me.m_displayBox(1), alpha, rr, gg, bb, fontname, -1)
-        alpha *= 255
-
         m_kernel.FindColorInPalette(Me.m_displayBox(1), alpha, rr, gg, bb, fontname, -1)
         alpha *= 255
         Dim tmpcol As Color = Color.FromArgb(alpha, rr, gg, bb)
@@ -364,7 +359,7 @@ Public Class OBJSocial
 
                 ' Leaves a 5 px gap after every button but the last; Calcul reserves 6 px per
                 ' button.
-                If (ccnt1 >= 0) And Not (ccnt1 = Me.m_socorder.Count - 1) Then cumul_height += real_height
+                If Not (ccnt1 = Me.m_socorder.Count - 1) Then cumul_height += real_height
 
             Next
 
@@ -382,7 +377,6 @@ Public Class OBJSocial
         Me.m_width = wi
         Me.m_height = hi
         m_padding = m_marge
-        m_border = m_border
         mycolor.Dispose()
         mybrush.Dispose()
         If fbrush IsNot Nothing Then fbrush.Dispose()
@@ -407,7 +401,7 @@ Public Class OBJSocial
     End Sub
 
     Public Overrides Sub DrawThumbnail(ByVal graf As System.Drawing.Graphics, ByVal wi As Integer, ByVal hi As Integer)
-        If m_bmp Is Nothing = True Then
+        If m_bmp Is Nothing Then
             m_bmp = sharebmp
         End If
 
@@ -522,31 +516,31 @@ Public Class OBJSocial
                 Select Case (Me.m_socorder(ccnt2))
                     Case "fb"
                         ' The Facebook button is offset 2 px less than the others.
-                        tempstring = CInt(Me.m_height - Me.facebmp.Height - 2) & "px; padding-right:" & real_height & "px;" & Chr(39) & ">"
+                        tempstring = Me.m_height - Me.facebmp.Height - 2 & "px; padding-right:" & real_height & "px;" & Chr(39) & ">"
                         str2 = strfb
                     Case "tw"
-                        tempstring = CInt(Me.m_height - Me.twitbmp.Height) & "px;  padding-right:" & real_height & "px;" & Chr(39) & ">"
+                        tempstring = Me.m_height - Me.twitbmp.Height & "px;  padding-right:" & real_height & "px;" & Chr(39) & ">"
                         str2 = strtw
                     Case "go"
-                        tempstring = CInt(Me.m_height - Me.googbmp.Height) & "px;  padding-right:" & real_height & "px;" & Chr(39) & ">"
+                        tempstring = Me.m_height - Me.googbmp.Height & "px;  padding-right:" & real_height & "px;" & Chr(39) & ">"
                         str2 = strgo
                     Case "li"
-                        tempstring = CInt(Me.m_height - Me.linkbmp.Height) & "px;  padding-right:" & real_height & "px;" & Chr(39) & ">"
+                        tempstring = Me.m_height - Me.linkbmp.Height & "px;  padding-right:" & real_height & "px;" & Chr(39) & ">"
                         str2 = strli
                     Case "st"
-                        tempstring = CInt(Me.m_height - Me.stumbmp.Height) & "px;  padding-right:" & real_height & "px;" & Chr(39) & ">"
+                        tempstring = Me.m_height - Me.stumbmp.Height & "px;  padding-right:" & real_height & "px;" & Chr(39) & ">"
                         str2 = strst
                     Case "tu"
-                        tempstring = CInt(Me.m_height - Me.tumbbmp.Height) & "px;  padding-right:" & real_height & "px;" & Chr(39) & ">"
+                        tempstring = Me.m_height - Me.tumbbmp.Height & "px;  padding-right:" & real_height & "px;" & Chr(39) & ">"
                         str2 = strtu
                     Case "re"
-                        tempstring = CInt(Me.m_height - Me.reddbmp.Height) & "px;  padding-right:" & real_height & "px;" & Chr(39) & ">"
+                        tempstring = Me.m_height - Me.reddbmp.Height & "px;  padding-right:" & real_height & "px;" & Chr(39) & ">"
                         str2 = stre
                     Case "di"
-                        tempstring = CInt(Me.m_height - Me.diggbmp.Height) & "px;  padding-right:" & real_height & "px;" & Chr(39) & ">"
+                        tempstring = Me.m_height - Me.diggbmp.Height & "px;  padding-right:" & real_height & "px;" & Chr(39) & ">"
                         str2 = strdi
                     Case "de"
-                        tempstring = CInt(Me.m_height - Me.delibmp.Height) & "px;  padding-right:" & real_height & "px;" & Chr(39) & ">"
+                        tempstring = Me.m_height - Me.delibmp.Height & "px;  padding-right:" & real_height & "px;" & Chr(39) & ">"
                         str2 = strde
                 End Select
                 fio.WriteString(str1 & tempstring & str2 & "</div>")
@@ -596,7 +590,7 @@ Public Class OBJSocial
             tabelem.Init()
             KernelManageObject.CLMManageObject.m_tabelems.Add(Me.m_objectwrp.dllname, tabelem)
         Else
-            tabelem = (KernelManageObject.CLMManageObject.m_tabelems.Item(Me.m_objectwrp.dllname))
+            tabelem = KernelManageObject.CLMManageObject.m_tabelems.Item(Me.m_objectwrp.dllname)
             tabelem.Reset(Me, Me.m_objectwrp)
         End If
         tab.Controls.Add(tabelem)
@@ -637,8 +631,6 @@ Public Class OBJSocial
         Dim tempcolor2 As Drawing.Color
         Dim alpha As Double
         Dim brush As System.Drawing.Brush
-        Dim oldw As Integer = Me.m_objectwrp.w
-        Dim oldh As Integer = Me.m_objectwrp.h
 
         If Me.m_socorder.Count = 0 Then Return Nothing
 
@@ -749,7 +741,6 @@ Public Class OBJSocial
         Dim tmpr As Integer
         Dim tmpg, tmpb, fnt, tmpbgcolor As Integer
         Dim backtrans As Boolean = False
-        Dim fname As String = ""
         m_kernel.FindColorInPalette(color, alpha, tmpr, tmpg, tmpb, fnt, -1)
         tmpbgcolor = alpha * 255
 
