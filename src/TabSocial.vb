@@ -203,7 +203,6 @@ Public Class TabSocial
     Private Sub displaycbo_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles displaycbo.SelectedIndexChanged
         If Not m_blnInitDone Then Exit Sub
         displayBox(0) = displaycbo.SelectedItem
-        If Not m_blnInitDone Then Exit Sub
         UpdateObject()
     End Sub
 
@@ -211,21 +210,18 @@ Public Class TabSocial
     Private Sub borderwidthnud_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles borderwidthnud.ValueChanged
         If Not m_blnInitDone Then Exit Sub
         displayBox(3) = borderwidthnud.Value
-        If Not m_blnInitDone Then Exit Sub
         UpdateObject()
     End Sub
 
     Private Sub bgccbo_SettingChanged() Handles Bodystartuclibcol.SettingChanged
         If Not m_blnInitDone Then Exit Sub
         displayBox(1) = Me.Bodystartuclibcol.Couleur
-        If Not m_blnInitDone Then Exit Sub
         UpdateObject()
     End Sub
 
     Private Sub borderccbo_SettingChanged() Handles borderccbo.SettingChanged
         If Not m_blnInitDone Then Exit Sub
         displayBox(2) = Me.borderccbo.Couleur
-        If Not m_blnInitDone Then Exit Sub
         UpdateObject()
     End Sub
 
