@@ -226,8 +226,8 @@ Public Class OBJSocial
     ''' object of 50+4+20 = 74 by 198+4+20 = 242.
     ''' </summary>
     Sub Calcul()
-        Dim m_actual_width As Integer = 0
-        Dim m_actual_height As Integer = 0
+        Dim actual_width As Integer = 0
+        Dim actual_height As Integer = 0
         m_border = CInt(Me.m_displayBox(3))
 
         If Me.m_socorder.Count > 0 Then
@@ -257,11 +257,11 @@ Public Class OBJSocial
                 End If
 
                 If (m_orientation = True) Then
-                    If m_actual_width < m_bmp.Width Then m_actual_width = m_bmp.Width
-                    m_actual_height += m_bmp.Height
+                    If actual_width < m_bmp.Width Then actual_width = m_bmp.Width
+                    actual_height += m_bmp.Height
                 Else
-                    If m_actual_height < m_bmp.Height Then m_actual_height = m_bmp.Height
-                    m_actual_width += m_bmp.Width
+                    If actual_height < m_bmp.Height Then actual_height = m_bmp.Height
+                    actual_width += m_bmp.Width
 
                 End If
 
@@ -269,16 +269,16 @@ Public Class OBJSocial
             If Me.m_socorder.Count > 1 Then
                 Me.m_isGroup = True
                 If m_orientation = True Then
-                    m_actual_height += (6 * Me.m_socorder.Count)
+                    actual_height += (6 * Me.m_socorder.Count)
                 Else
-                    m_actual_width += (6 * Me.m_socorder.Count)
+                    actual_width += (6 * Me.m_socorder.Count)
 
                 End If
             Else
                 Me.m_isGroup = False
             End If
-            m_width = m_actual_width
-            m_height = m_actual_height
+            m_width = actual_width
+            m_height = actual_height
         Else
             m_bmp = sharebmp
             m_height = 73
@@ -298,14 +298,14 @@ Public Class OBJSocial
         Dim fontname, rr, gg, bb As Integer
         Dim alpha As Double
         Dim lPath As Drawing2D.GraphicsPath
-        Dim m_marge As Integer = 10
+        Dim marge As Integer = 10
         Dim mradius As Integer = 0
 
         m_kernel.FindColorInPalette(Me.m_displayBox(2), alpha, rr, gg, bb, fontname, -1)
 
         ' Palette alpha is scaled by 255 before Color.FromArgb, which only accepts 0 to 255.
         alpha *= 255
-        Dim mycolor As New Pen(Color.FromArgb(alpha, rr, gg, bb))
+        Dim mypen As New Pen(Color.FromArgb(alpha, rr, gg, bb))
         Dim mybrush As New SolidBrush(Color.FromArgb(alpha, rr, gg, bb))
         m_kernel.FindColorInPalette(Me.m_displayBox(1), alpha, rr, gg, bb, fontname, -1)
         alpha *= 255
@@ -319,25 +319,25 @@ Public Class OBJSocial
 
         'reset dims
         hi = 0
-        Dim real_height As Integer = 0
-        Dim cumul_height As Integer = 0
+        Dim button_gap As Integer = 0
+        Dim cumul_offset As Integer = 0
 
         If Me.m_socorder.Count > 0 Then
             wi = Me.m_width
             hi = Me.m_height
-            real_height = 5
+            button_gap = 5
             If Me.m_border <> 0 Then
                 ' Draws m_border + 1 nested outlines, one pixel apart, to build a border m_border
                 ' pixels thick.
                 For m As Integer = Me.m_border To 0 Step -1
-                    graf.DrawRectangle(mycolor, xi + m, yi + m, wi - (m * 2) + (m_marge * 2) + (m_border * 2), hi - (m * 2) + (m_marge * 2) + (m_border * 2))
+                    graf.DrawRectangle(mypen, xi + m, yi + m, wi - (m * 2) + (marge * 2) + (m_border * 2), hi - (m * 2) + (marge * 2) + (m_border * 2))
                 Next
             End If
 
             lPath = New Drawing2D.GraphicsPath
             fbrush.Dispose()
             fbrush = GetBrush(Me.m_displayBox(5), tmpcol, tmpcol2, 0 + Me.m_border + xi, 0 + Me.m_border + yi, wi + (m_padding * 2), hi + (m_padding * 2) + 2)
-            AddRoundRect(lPath, 0 + Me.m_border + xi, 0 + Me.m_border + yi, wi + (m_marge * 2), hi + (m_marge * 2), mradius)
+            AddRoundRect(lPath, 0 + Me.m_border + xi, 0 + Me.m_border + yi, wi + (marge * 2), hi + (marge * 2), mradius)
 
             graf.FillPath(fbrush, lPath)
 
@@ -347,19 +347,19 @@ Public Class OBJSocial
                 Me.m_bmp = CType(Me.imagemap.Item(Me.m_socorder(ccnt1)), Bitmap)
 
                 If (Me.m_orientation = True) Then
-                    graf.DrawImage(Me.m_bmp, xi + m_marge + Me.m_border, yi + cumul_height + m_marge + Me.m_border, Me.m_bmp.Width, Me.m_bmp.Height)
-                    cumul_height += Me.m_bmp.Height
+                    graf.DrawImage(Me.m_bmp, xi + marge + Me.m_border, yi + cumul_offset + marge + Me.m_border, Me.m_bmp.Width, Me.m_bmp.Height)
+                    cumul_offset += Me.m_bmp.Height
                 Else
                     ' Horizontal buttons are bottom-aligned by offsetting each by m_height minus
                     ' its own height; the HTML export applies the same offset as padding-top.
-                    graf.DrawImage(Me.m_bmp, xi + cumul_height + m_marge + Me.m_border, yi + m_marge + Me.m_border + Me.m_height - m_bmp.Height, Me.m_bmp.Width, Me.m_bmp.Height)
+                    graf.DrawImage(Me.m_bmp, xi + cumul_offset + marge + Me.m_border, yi + marge + Me.m_border + Me.m_height - m_bmp.Height, Me.m_bmp.Width, Me.m_bmp.Height)
 
-                    cumul_height += Me.m_bmp.Width
+                    cumul_offset += Me.m_bmp.Width
                 End If
 
                 ' Leaves a 5 px gap after every button but the last; Calcul reserves 6 px per
                 ' button.
-                If Not (ccnt1 = Me.m_socorder.Count - 1) Then cumul_height += real_height
+                If Not (ccnt1 = Me.m_socorder.Count - 1) Then cumul_offset += button_gap
 
             Next
 
@@ -368,16 +368,16 @@ Public Class OBJSocial
             graf.DrawImage(Me.m_bmp, xi, yi, Me.m_bmp.Width, Me.m_bmp.Height)
             hi = 73
             wi = 73
-            real_height = 0
-            m_marge = 0
+            button_gap = 0
+            marge = 0
             Me.m_border = 0
         End If
         ' Draw writes its final sizes back into the fields, so in the empty case m_width, m_height
         ' and m_border become 73, 73 and 0 for the exports that follow.
         Me.m_width = wi
         Me.m_height = hi
-        m_padding = m_marge
-        mycolor.Dispose()
+        m_padding = marge
+        mypen.Dispose()
         mybrush.Dispose()
         If fbrush IsNot Nothing Then fbrush.Dispose()
         If lPath IsNot Nothing Then lPath.Dispose()
@@ -456,13 +456,13 @@ Public Class OBJSocial
 
         Dim strgo = "<script type='text/javascript' src='https://apis.google.com/js/plusone.js'></script><g:plusone size=" & Chr(34) & "tall" & Chr(34) & "></g:plusone>"
         Dim strli = "<script src='https://platform.linkedin.com/in.js' type='text/javascript'></script><script type='IN/Share' data-counter='top'></script>"
-        Dim stre = "<script type='text/javascript' src='https://www.reddit.com/static/button/button3.js'></script>"
+        Dim strre = "<script type='text/javascript' src='https://www.reddit.com/static/button/button3.js'></script>"
         Dim strdi = "<script src='https://widgets.digg.com/buttons.js' type='text/javascript'></script><a class='DiggThisButton DiggMedium'></a>"
         Dim strst = "<script src='https://www.stumbleupon.com/hostedbadge.php?s=5'></script>"
         Dim strtu = "<a href='https://www.tumblr.com/share' title='Share on Tumblr' style='display:inline-block; text-indent:-9999px; overflow:hidden; width:81px; height:20px; background:url(" & Chr(34) & "https://platform.tumblr.com/v1/share_1.png" & Chr(34) & ") top left no-repeat transparent;'>Share on Tumblr</a>"
         Dim strde = "<script type='text/javascript' src='https://ajax.googleapis.com/ajax/libs/jquery/1.3.2/jquery.min.js'></script><script type='text/javascript' src='https://delicious-button.googlecode.com/files/jquery.delicious-button-1.0.min.js'></script> <div style='margin-right:10px;padding-bottom:5px;'><a class='delicious-button'  href='https://delicious.com/save'>   &lt;!-- {      url:'<data:post.url/>'      ,title:'<data:post.title/>'      ,button:'wide'   } --&gt;   Save on Delicious</a></div>"
 
-        Dim real_height As Integer = 5
+        Dim button_gap As Integer = 5
         Dim str1 As String = "<div style='float:left;padding-top:"
         Dim str2 As String = ""
 
@@ -490,7 +490,7 @@ Public Class OBJSocial
                     Case "tu"
                         str2 = strtu
                     Case "re"
-                        str2 = stre
+                        str2 = strre
                     Case "di"
                         str2 = strdi
                     Case "de"
@@ -508,39 +508,39 @@ Public Class OBJSocial
                 ' Horizontal buttons float left with a 5 px right gap, except the last, to match
                 ' the spacing in Draw.
                 If Not (ccnt2 = Me.m_socorder.Count - 1) Then
-                    real_height = 5
+                    button_gap = 5
                 Else
-                    real_height = 0
+                    button_gap = 0
                 End If
 
                 Select Case (Me.m_socorder(ccnt2))
                     Case "fb"
                         ' The Facebook button is offset 2 px less than the others.
-                        tempstring = Me.m_height - Me.facebmp.Height - 2 & "px; padding-right:" & real_height & "px;" & Chr(39) & ">"
+                        tempstring = Me.m_height - Me.facebmp.Height - 2 & "px; padding-right:" & button_gap & "px;" & Chr(39) & ">"
                         str2 = strfb
                     Case "tw"
-                        tempstring = Me.m_height - Me.twitbmp.Height & "px;  padding-right:" & real_height & "px;" & Chr(39) & ">"
+                        tempstring = Me.m_height - Me.twitbmp.Height & "px;  padding-right:" & button_gap & "px;" & Chr(39) & ">"
                         str2 = strtw
                     Case "go"
-                        tempstring = Me.m_height - Me.googbmp.Height & "px;  padding-right:" & real_height & "px;" & Chr(39) & ">"
+                        tempstring = Me.m_height - Me.googbmp.Height & "px;  padding-right:" & button_gap & "px;" & Chr(39) & ">"
                         str2 = strgo
                     Case "li"
-                        tempstring = Me.m_height - Me.linkbmp.Height & "px;  padding-right:" & real_height & "px;" & Chr(39) & ">"
+                        tempstring = Me.m_height - Me.linkbmp.Height & "px;  padding-right:" & button_gap & "px;" & Chr(39) & ">"
                         str2 = strli
                     Case "st"
-                        tempstring = Me.m_height - Me.stumbmp.Height & "px;  padding-right:" & real_height & "px;" & Chr(39) & ">"
+                        tempstring = Me.m_height - Me.stumbmp.Height & "px;  padding-right:" & button_gap & "px;" & Chr(39) & ">"
                         str2 = strst
                     Case "tu"
-                        tempstring = Me.m_height - Me.tumbbmp.Height & "px;  padding-right:" & real_height & "px;" & Chr(39) & ">"
+                        tempstring = Me.m_height - Me.tumbbmp.Height & "px;  padding-right:" & button_gap & "px;" & Chr(39) & ">"
                         str2 = strtu
                     Case "re"
-                        tempstring = Me.m_height - Me.reddbmp.Height & "px;  padding-right:" & real_height & "px;" & Chr(39) & ">"
-                        str2 = stre
+                        tempstring = Me.m_height - Me.reddbmp.Height & "px;  padding-right:" & button_gap & "px;" & Chr(39) & ">"
+                        str2 = strre
                     Case "di"
-                        tempstring = Me.m_height - Me.diggbmp.Height & "px;  padding-right:" & real_height & "px;" & Chr(39) & ">"
+                        tempstring = Me.m_height - Me.diggbmp.Height & "px;  padding-right:" & button_gap & "px;" & Chr(39) & ">"
                         str2 = strdi
                     Case "de"
-                        tempstring = Me.m_height - Me.delibmp.Height & "px;  padding-right:" & real_height & "px;" & Chr(39) & ">"
+                        tempstring = Me.m_height - Me.delibmp.Height & "px;  padding-right:" & button_gap & "px;" & Chr(39) & ">"
                         str2 = strde
                 End Select
                 fio.WriteString(str1 & tempstring & str2 & "</div>")
